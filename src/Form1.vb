@@ -120,7 +120,7 @@ Public Class Form1
         Dim pinger As Ping = New Ping()
 
         Try
-            pinger.Send("203.0.113.10")
+            pinger.Send(key.GetValue("DownloadServer", "203.0.113.10").ToString)
             SRV1 = "ist Online"
             Me.picDownload.Visible = True
         Catch PingException As Exception
@@ -129,7 +129,7 @@ Public Class Form1
         End Try
 
 
-        Dim server1 As New Net.IPEndPoint(Net.IPAddress.Parse("203.0.113.20"), 2302)
+        Dim server1 As New Net.IPEndPoint(Net.IPAddress.Parse(key.GetValue("GameServer", "203.0.113.20").ToString), 2302)
 
         Dim server As New UdpClient()
         Try
