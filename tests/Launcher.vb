@@ -108,6 +108,7 @@ Public Class Launcher
         For Each pair In saved
             Key.SetValue(pair.Key, pair.Value)
         Next
+        Key.Flush()
         Key.Close()
     End Sub
 End Class
