@@ -46,14 +46,16 @@ Public Class LauncherTests
     <Fact>
     Sub PlayStartsTheSavedPathWithTheSavedParameters()
         Dim game = Path.Combine(Launcher.Stubs, "arma3battleye.exe")
+        Dim recorded = game & ".args"
+        File.Delete(recorded)
         Using l As New Launcher()
             l.Key.SetValue("Pfad", game)
             l.Key.SetValue("Parameter", "-nosplash -world=empty")
             l.Start().Raise(l.Main.picSpielen, "OnClick")
-            Dim args = l.WaitFor(Function() File.Exists(game & ".args"))
-            Assert.Equal({"0", "1", "-connect=serverip", "-nosplash", "-world=empty"}, l.WaitFor(Function() File.ReadAllLines(game & ".args")))
-            File.Delete(game & ".args")
+            l.WaitFor(Function() File.Exists(recorded) AndAlso File.ReadAllLines(recorded).Length > 0)
+            Assert.Equal({"0", "1", "-connect=serverip", "-nosplash", "-world=empty"}, File.ReadAllLines(recorded))
         End Using
+        File.Delete(recorded)
     End Sub
 
     <Fact>
