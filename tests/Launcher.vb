@@ -23,18 +23,16 @@ Public Class Launcher
 
     ''' <summary>One UI thread runs each start in turn, as the program has one UI thread.</summary>
     Private Shared ReadOnly starts As New Concurrent.BlockingCollection(Of Action)
-    Private Shared ReadOnly ui As Thread = StartUiThread()
 
-    Private Shared Function StartUiThread() As Thread
-        Dim t As New Thread(Sub()
-                                For Each run In starts.GetConsumingEnumerable()
-                                    run()
-                                Next
-                            End Sub) With {.IsBackground = True}
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        Return t
-    End Function
+    Shared Sub New()
+        Dim ui As New Thread(Sub()
+                                 For Each run In starts.GetConsumingEnumerable()
+                                     run()
+                                 Next
+                             End Sub) With {.IsBackground = True}
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+    End Sub
 
     Sub New()
         For Each name In Key.GetValueNames()
