@@ -310,7 +310,7 @@ Partial Class Form1
         '
         Me.OpenFileDialog1.DereferenceLinks = False
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.OpenFileDialog1.Filter = "Ausführbare Dateien|.exe"
+        Me.OpenFileDialog1.Filter = "Ausführbare Dateien|*.exe"
         '
         'PictureBox1
         '

@@ -54,7 +54,7 @@ Public Class Form1
     Private Sub TellaRix_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         Try
-            If Version <> key.GetValue("Version").ToString() Then
+            If Version IsNot Nothing AndAlso Version <> key.GetValue("Version").ToString() Then
                 Me.UpdateAval()
             End If
         Catch ex As Exception
@@ -83,6 +83,7 @@ Public Class Form1
     End Sub
 
     Sub UpdateExecute()
+        If MyWebClient.IsBusy Then Exit Sub
         Me.pnlUpdateInfo.Visible = False
         Me.pnlUpdateInfoClose.Visible = False
         Me.pnlWebBrowser.Height = 169
@@ -99,6 +100,7 @@ Public Class Form1
     End Sub
 
     Sub DownloadExecute()
+        If MyWebClient.IsBusy Then Exit Sub
         Me.pnlUpdateInfo.Visible = False
         Me.pnlUpdateInfoClose.Visible = False
         Me.pnlWebBrowser.Height = 169
@@ -120,13 +122,14 @@ Public Class Form1
         Dim pinger As Ping = New Ping()
 
         Try
-            pinger.Send(key.GetValue("DownloadServer", "203.0.113.10").ToString)
+            If pinger.Send(key.GetValue("DownloadServer", "203.0.113.10").ToString).Status <> IPStatus.Success Then Throw New PingException("Keine Antwort vom Downloadserver")
             SRV1 = "ist Online"
             Me.picDownload.Visible = True
         Catch PingException As Exception
             SRV1 = "ist Offline"
             Me.picDownload.Visible = False
         End Try
+        pinger.Dispose()
 
 
         Dim server1 As New Net.IPEndPoint(Net.IPAddress.Parse(key.GetValue("GameServer", "203.0.113.20").ToString), 2302)
@@ -164,9 +167,9 @@ Public Class Form1
     End Sub
 
 
-    Private Sub MyWebClient_Finished(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyWebClient.DownloadFileCompleted
+    Private Sub MyWebClient_Finished(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles MyWebClient.DownloadFileCompleted
         W.Stop()
-        Me.labProgress.Text = "Download erfolgreich abgeschlossen"
+        Me.labProgress.Text = If(e.Error Is Nothing, "Download erfolgreich abgeschlossen", "Download fehlgeschlagen")
     End Sub
 
     Private Sub picUpdate_Click(sender As System.Object, e As System.EventArgs) Handles picUpdate.Click

@@ -111,8 +111,9 @@ Public Class Pbar
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         MyBase.OnPaint(e)
-        ' A new brush is created on every paint, so it is disposed at the end of this method.
-        Dim gr As Brush = New TextureBrush(My.Resources.PbarBGB)
+        ' A new bitmap and brush are created on every paint, so both are disposed at the end of this method.
+        Dim bg As Image = My.Resources.PbarBGB
+        Dim gr As Brush = New TextureBrush(bg)
         ' The division is done in Double before rounding, e.g. 45 percent of Width 150 is 67.5,
         ' which CInt rounds to 68; at 0 nothing is filled.
         Dim w As Integer = CInt(percent / 100 * Width)
@@ -126,6 +127,7 @@ Public Class Pbar
 
         End With
         gr.Dispose()
+        bg.Dispose()
 
     End Sub
 

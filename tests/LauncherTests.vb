@@ -138,13 +138,25 @@ Public Class LauncherTests
     Sub MissionDownloadsIntoItsOwnRememberedFolderWithProgress()
         Using l = New Launcher().Start()
             Download(l, l.Main.picDownload, "InitialMissionDownloadDir", "Altis_Life.Altis.pbo")
+
+            ' While a download waits on a server that doesn't answer, a click starts no second one;
+            ' when that server goes away, the download ends as failed.
+            Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            silent.Start()
+            Dim target = Path.GetTempFileName()
+            l.OnUi(Sub() l.Main.MyWebClient.DownloadFileAsync(New Uri("http://127.0.0.1:" & CType(silent.LocalEndpoint, Net.IPEndPoint).Port), target))
+            l.Raise(l.Main.picDownload, "OnClick")
+            Assert.DoesNotContain(l.OnUi(Function() Application.OpenForms.OfType(Of Form).ToList()), Function(f) f.GetType().Name = "DialogForm")
+            silent.Stop()
+            l.WaitFor(Function() l.OnUi(Function() l.Main.labProgress.Text = "Download fehlgeschlagen"))
+            File.Delete(target)
         End Using
     End Sub
 
     <Fact>
     Sub MissionDownloadWithTheServerOfflineShowsTheMessage()
         Using l As New Launcher()
-            l.Key.SetValue("DownloadServer", "unreachable.invalid")
+            l.Key.SetValue("DownloadServer", "198.51.100.1") ' a documentation address that no host answers
             l.Start().Raise(l.Main.picDownload, "OnClick")
             Assert.StartsWith("Der Downloadserver ist aktuell leider nicht zu erreichen", l.Message())
         End Using
