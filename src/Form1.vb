@@ -15,20 +15,17 @@ Public Class Form1
 
         Me.OnlineOrNotOnline()
 
-        Dim Error1 As Exception
-
         Try
             MyWebClient.DownloadFile("http://launcher.example/version/version.txt", Windows.Forms.Application.StartupPath & "\version.txt")      ' Ladet die datei & /n
-        Catch Error1
+        Catch
         End Try
 
-        Dim Error2 As Exception
         Try
 
             Version = IO.File.ReadAllText(Windows.Forms.Application.StartupPath & "\version.txt")
             IO.File.Delete(Windows.Forms.Application.StartupPath & "\version.txt")
 
-        Catch Error2
+        Catch
         End Try
 
         key.SetValue("Version", "1.0.0")
@@ -158,7 +155,7 @@ Public Class Form1
                                                     ByVal e As System.Net.DownloadProgressChangedEventArgs) _
                                                     Handles MyWebClient.DownloadProgressChanged
         Pbar1.Value = e.ProgressPercentage
-        Me.labDownloadPercent.Text = Math.Round(CDec(e.ProgressPercentage), 0).ToString & " %"
+        Me.labDownloadPercent.Text = e.ProgressPercentage.ToString & " %"
         totalbytes = e.TotalBytesToReceive
         bytes = e.BytesReceived
         Me.labProgress.Text = EXT.FormatBytes(bytes) & " / " &
