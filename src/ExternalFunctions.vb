@@ -1,19 +1,19 @@
 Imports System.Math
 
 Public Class ExternalFunctions
-    Function FormatBytes(BytesCaller As Double) As String
+    Function FormatBytes(BytesToFormat As Double) As String
         Try
-            Select Case BytesCaller
+            Select Case BytesToFormat
                 ' Negative values, 1 TiB or more, and fractions between ranges like 1023.5 return
                 ' an empty string.
                 Case 1073741824 To 1099511627775
-                    Return Math.Round(BytesCaller / 1024 / 1024 / 1024, 1).ToString & " GB"
+                    Return Math.Round(BytesToFormat / 1024 / 1024 / 1024, 1).ToString & " GB"
                 Case 1 * 1024 * 1024 To 1073741823
-                    Return Math.Round(BytesCaller / 1024 / 1024, 1).ToString & " MB"
+                    Return Math.Round(BytesToFormat / 1024 / 1024, 1).ToString & " MB"
                 Case 1 * 1024 To 1 * 1024 * 1024 - 1
-                    Return Math.Round(BytesCaller / 1024, 1).ToString & " KB"
+                    Return Math.Round(BytesToFormat / 1024, 1).ToString & " KB"
                 Case 0 To 1 * 1024 - 1
-                    Return Math.Round(BytesCaller, 1).ToString & " bytes"
+                    Return Math.Round(BytesToFormat, 1).ToString & " bytes"
                 Case Else
                     Return ""
             End Select

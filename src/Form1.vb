@@ -122,7 +122,7 @@ Public Class Form1
             If pinger.Send(key.GetValue("DownloadServer", "203.0.113.10").ToString).Status <> IPStatus.Success Then Throw New PingException("Keine Antwort vom Downloadserver")
             SRV1 = "ist Online"
             Me.picDownload.Visible = True
-        Catch PingException As Exception
+        Catch ex As Exception
             SRV1 = "ist Offline"
             Me.picDownload.Visible = False
         End Try

@@ -82,7 +82,7 @@ Public Class Settings
     ''' With no border, dragging works by sending WM_NCLBUTTONDOWN with HTCAPTION (2), as if the
     ''' title bar were pressed.
     ''' </summary>
-    Private Sub TellaRix_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub Settings_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' Mouse capture is released first so the system move loop can take over the drag.
             MyBase.Capture = False
