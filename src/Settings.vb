@@ -86,8 +86,7 @@ Public Class Settings
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' Mouse capture is released first so the system move loop can take over the drag.
             MyBase.Capture = False
-            Dim m As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
-            Me.WndProc(m)
+            Me.WndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
         End If
     End Sub
 #End Region
